@@ -176,7 +176,7 @@ Public Class frmFinale
         lblDomanda.Height = 52
         lblDomanda.Font = New Font("Microsoft Sans Serif", 14, FontStyle.Regular)
         lblDomanda.ForeColor = Color.Black
-        If lblGol1.Text > lblGol2.Text Then
+        If CInt(lblGol1.Text) > CInt(lblGol2.Text) Then
             lblDomanda.Text = "Congratulazioni: la tua squadra ha vinto la Coppa." & vbNewLine & "Premi questo pulsante per aggiornare il tabellone:"
             G.DrawImage(btnSquadra1.Image, R2, R3, GraphicsUnit.Pixel)
         Else

@@ -162,7 +162,7 @@ Public Class frmSemifinale
         lblDomanda.Font = New Font("Microsoft Sans Serif", 14, FontStyle.Regular)
         lblDomanda.ForeColor = Color.Black
 
-        If lblGol1.Text > lblGol2.Text Then
+        If CInt(lblGol1.Text) > CInt(lblGol2.Text) Then
             lblDomanda.Text = "Complimenti: la tua squadra va in finale." _
                 & vbCrLf & "Premi il pulsante qui a destra per aggiornare il tabellone:"
             Grafici3.DrawImage(btnSquadra1.Image, rett_dst3, rett_src3, GraphicsUnit.Pixel)

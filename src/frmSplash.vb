@@ -6,6 +6,6 @@ Public Class frmSplash
     End Sub
 
     Private Sub frmSplash_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-
+        Call ImpostaDomande()
     End Sub
 End Class
