@@ -25,7 +25,7 @@ Public Class frmSceltaSquadra
         SquadraPartecipante(1) = sender.Tag
         SquadraSorteggiata(sender.Tag) = True
         NomeSquadraInTabellone(1) = sender.Text
-        frmTabellone.Show()
+        frmTabellone.Show(frmSplash)
         Me.Close()
     End Sub
 End Class
