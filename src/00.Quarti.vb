@@ -212,16 +212,21 @@ Public Class frmQuarti
     End Sub
 
     ''' <summary>
-    ''' Both timers pause while the dialog is open, so the clock and melina count do not run.
+    ''' Both timers pause while the dialog is open, so the clock and melina count do not run. They
+    ''' restart only if they were running: not during a goal celebration, in golden-goal time or
+    ''' after the end.
     ''' </summary>
     Private Sub btnEsci_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEsci.Click
+        Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
         Dim Risposta As Integer = MsgBox("Vuoi uscire dal gioco?", vbYesNo + vbQuestion)
         ' End terminates the whole application at once, without closing forms.
         If Risposta = vbYes Then End
-        TimerPrincipale.Enabled = True
-        TimerMelina.Enabled = True
+        If InGioco Then
+            TimerPrincipale.Enabled = True
+            TimerMelina.Enabled = True
+        End If
     End Sub
 
     Private Sub btnTabellone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTabellone.Click
@@ -309,11 +314,14 @@ Ricerca2:
     End Sub
 
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
+        Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
         MsgBox("Rispondi alla richiesta in basso." & Chr(13) & Chr(10) & "Se rispondi esattamente porti la palla avanti, sino a fare gol." & Chr(13) & Chr(10) & "La partita dura tre minuti." & Chr(13) & Chr(10) & "In caso di parità, la partita continua sino a quando una delle due squadre fa un golden gol." & Chr(13) & Chr(10) & "Se sei in vantaggio, attenzione a non perdere troppo tempo, perchè dopo 15 secondi di melina la palla passa alla squadra avversaria.", vbInformation)
-        TimerPrincipale.Enabled = True
-        TimerMelina.Enabled = True
+        If InGioco Then
+            TimerPrincipale.Enabled = True
+            TimerMelina.Enabled = True
+        End If
     End Sub
 
     Private Sub PosizionePallone()
@@ -341,7 +349,10 @@ Ricerca2:
             Case 7
                 GID3.DrawImage(My.Resources.Sfondo7, Dest3, Sorg3, GraphicsUnit.Pixel)
         End Select
+        GID3.Dispose()
+        Dim Vecchia As Image = PicCentroCampo.Image
         PicCentroCampo.Image = Imm3
+        Vecchia.Dispose()
         ' Position 1 is a goal against and 7 a goal for. Both reset the ball to 3 and stop the
         ' clock and melina timers until the celebration in TimerPallaAlCentro_Tick ends.
         If Posizione < 2 Then
@@ -466,6 +477,9 @@ Ricerca2:
             Suono.Play()
             Melina = 0
             Posizione = Posizione - 1
+            ' As after a click, the set goes away; a goal would otherwise leave it clickable.
+            btnRisposta1.Visible = False
+            btnRisposta2.Visible = False
             Call PosizionePallone()
         End If
     End Sub

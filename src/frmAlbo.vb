@@ -16,9 +16,9 @@ Public Class frmAlbo
 
         'Leggo l'albo dal file TXT:
         Dim Albo As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\Albo.txt")
-        ' The appended line break leaves one empty last entry, which the labelling loop skips; a
-        ' file already ending in a line break gives an extra empty entry that does get a year.
-        Albo &= vbCrLf
+        ' A line break already at the end is dropped, so the appended one leaves a single empty
+        ' last entry, which the labelling loop skips.
+        Albo = Albo.TrimEnd(ControlChars.Cr, ControlChars.Lf) & vbCrLf
 
         'Carico l'albo nell'array del programma:
         Campioni = Split(Albo, vbCrLf)

@@ -17,7 +17,7 @@ Public Class frmFinale
     Dim Melina As Integer = 0
     Dim Clic As Integer = 0
     Dim SommaTagRisposte As Integer = 0
-    Private Colore(6) As Color
+    Private Colore(5) As Color
     Private CadutaCoriandoli As Boolean = False
     Private Caso As Random = New Random()
     Private Sacchetto As List(Of Coriandolo) = New List(Of Coriandolo)
@@ -346,11 +346,14 @@ Public Class frmFinale
 
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         ' attiva o disattiva il timer:
+        Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
         MsgBox("Rispondi alla richiesta in basso." & vbNewLine & "Se rispondi esattamente porti la palla avanti, sino a fare gol." & vbNewLine & "La partita dura tre minuti." & vbNewLine & "In caso di parità, la partita continua sino a quando una delle due squadre fa un golden gol." & vbNewLine & "Attenzione a non perdere troppo tempo, perchè dopo 10 secondi di melina la palla passa alla squadra avversaria.", MsgBoxStyle.Information)
-        TimerPrincipale.Enabled = True
-        TimerMelina.Enabled = True
+        If InGioco Then
+            TimerPrincipale.Enabled = True
+            TimerMelina.Enabled = True
+        End If
     End Sub
 
     Private Sub PosizionePallone()
@@ -376,7 +379,10 @@ Public Class frmFinale
             Case 7
                 G.DrawImage(My.Resources.Sfondo7, R2, R3, GraphicsUnit.Pixel)
         End Select
+        G.Dispose()
+        Dim Vecchia As Image = PicCentroCampo.Image
         PicCentroCampo.Image = OriginaleChiaro
+        Vecchia.Dispose()
         ' Position 1 is a goal for the second team and 7 for the first; from the centre value 3
         ' the second team needs two steps back, the first team four steps forward.
         If Posizione < 2 Then
@@ -508,18 +514,27 @@ Public Class frmFinale
             S.Play()
             Melina = 0
             Posizione = Posizione - 1
+            ' As after a click, the set goes away; a goal would otherwise leave it clickable.
+            btnRisposta1.Visible = False
+            btnRisposta2.Visible = False
+            BtnRisposta3.Visible = False
+            btnRisposta4.Visible = False
             Call PosizionePallone()
         End If
     End Sub
 
     Private Sub btnEsci_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEsci.Click
         ' attiva o disattiva il timer:
+        Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
         ' End stops the process at once without closing the forms.
         If MsgBox("Vuoi uscire dal gioco?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then End
-        TimerPrincipale.Enabled = True
-        TimerMelina.Enabled = True
+        ' Only a running match restarts: not a goal celebration, golden-goal time or the end.
+        If InGioco Then
+            TimerPrincipale.Enabled = True
+            TimerMelina.Enabled = True
+        End If
     End Sub
 
     Private Sub btnTabellone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTabellone.Click
@@ -560,7 +575,9 @@ Public Class frmFinale
         If CadutaCoriandoli Then
             e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
             For Each Coriandolo As Coriandolo In Sacchetto
-                e.Graphics.FillEllipse(New SolidBrush(Coriandolo.Colore), Coriandolo.Left, Coriandolo.Top, Coriandolo.Width, Coriandolo.Height)
+                Using Pennello As New SolidBrush(Coriandolo.Colore)
+                    e.Graphics.FillEllipse(Pennello, Coriandolo.Left, Coriandolo.Top, Coriandolo.Width, Coriandolo.Height)
+                End Using
             Next
         End If
     End Sub

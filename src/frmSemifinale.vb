@@ -223,6 +223,7 @@ Public Class frmSemifinale
     End Sub
 
     Private Sub btnEsci_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEsci.Click
+        Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
 
@@ -236,8 +237,11 @@ Public Class frmSemifinale
 
 
         End Select
-        TimerPrincipale.Enabled = True
-        TimerMelina.Enabled = True
+        ' Only a running match restarts: not a goal celebration, golden-goal time or the end.
+        If InGioco Then
+            TimerPrincipale.Enabled = True
+            TimerMelina.Enabled = True
+        End If
     End Sub
 
     Private Sub btnTabellone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTabellone.Click
@@ -413,6 +417,7 @@ Goldengol2:
     End Sub
 
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
+        Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
         MsgBox("Rispondi alla richiesta in basso." _
@@ -420,8 +425,10 @@ Goldengol2:
                 & vbCrLf & "La partita dura tre minuti." _
                 & vbCrLf & "In caso di parità, la partita continua sino a quando una delle due squadre fa un golden gol." _
                 & vbCrLf & "Attenzione a non perdere troppo tempo, perchè dopo 15 secondi di melina la palla passa alla squadra avversaria.", MsgBoxStyle.Information)
-        TimerPrincipale.Enabled = True
-        TimerMelina.Enabled = True
+        If InGioco Then
+            TimerPrincipale.Enabled = True
+            TimerMelina.Enabled = True
+        End If
 
     End Sub
 
@@ -454,7 +461,10 @@ Goldengol2:
                 Grafici22.DrawImage(My.Resources.Sfondo7, rett_dst22, rett_src22, GraphicsUnit.Pixel)
         End Select
 
+        Grafici22.Dispose()
+        Dim Vecchia As Image = PicCentroCampo.Image
         PicCentroCampo.Image = ImmagineNew22
+        Vecchia.Dispose()
 
         '===============================
         'GOL
@@ -594,6 +604,11 @@ Goldengol2:
             Colpo.Play()
             Melina = 0
             Posizione = Posizione - 1
+            ' As after a click, the set goes away; a goal would otherwise leave it clickable.
+            btnRisposta1.Visible = False
+            btnRisposta2.Visible = False
+            BtnRisposta3.Visible = False
+            btnRisposta4.Visible = False
             PosizionePallone()
         End If
     End Sub

@@ -90,8 +90,10 @@ Public Class frmTabellone
         Dim Vince As Integer = Vincente(13)
         Dim Numero As Integer = Casella("Label", Vince).Tag
         lblMessaggio.Text = Nazione(Numero) & " festeggia: " & Articolo(Numero) & Casella("Label", Vince).Text & " vince la Coppa"
-        ' Albo.txt has no line break after its last winner, so the new one brings its own.
-        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\Albo.txt", vbCrLf & Casella("Label", Vince).Text, True)
+        ' A line break after the last winner is dropped, so that the new one, which brings its own,
+        ' follows it on the next line.
+        Dim Percorso As String = My.Application.Info.DirectoryPath & "\Albo.txt"
+        My.Computer.FileSystem.WriteAllText(Percorso, My.Computer.FileSystem.ReadAllText(Percorso).TrimEnd(ControlChars.Cr, ControlChars.Lf) & vbCrLf & Casella("Label", Vince).Text, False)
     End Sub
 
     ''' <summary>

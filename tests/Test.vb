@@ -111,6 +111,9 @@ Public Class Partite
         MyProject.Forms.frmTabellone.btnPartita.PerformClick()
         With MyProject.Forms.frmQuarti
             Solleva(.TimerFischioIniziale, "OnTick")
+            Rispondi(DialogResult.No)
+            .btnEsci.PerformClick()
+            Assert.True(.TimerPrincipale.Enabled)
             Clicca(MyProject.Forms.frmQuarti, "si", 3)
             Assert.Equal("0", .lblGol1.Text)
             Clicca(MyProject.Forms.frmQuarti, "si")
@@ -143,6 +146,10 @@ Public Class Partite
             Solleva(.TimerPrincipale, "OnTick", 182)
             Assert.Equal("Golden gol", .lblTempo.Text)
             Assert.False(.btnTabellone.Visible)
+            ' Staying in the game does not start the clock that ran out.
+            Rispondi(DialogResult.No)
+            .btnEsci.PerformClick()
+            Assert.False(.TimerPrincipale.Enabled)
 
             Clicca(MyProject.Forms.frmQuarti, "no", 2)
             Solleva(.TimerPallaAlCentro, "OnTick", 12)
@@ -170,6 +177,10 @@ Public Class Partite
 
         Clicca(Semi, "no", 2)
         Assert.Equal("1", Semi.lblGol2.Text)
+        ' Staying in the game does not start the clock during the celebration.
+        Rispondi(DialogResult.No)
+        Semi.btnEsci.PerformClick()
+        Assert.False(Semi.TimerPrincipale.Enabled)
         Solleva(Semi.TimerPrincipale, "OnTick", 182)
         Assert.True(Eliminazione)
         Semi.btnTabellone.PerformClick()
@@ -207,10 +218,19 @@ Public Class Partite
             MyProject.Forms.frmTabellone.btnPartita.PerformClick()
             Dim Finale As frmFinale = MyProject.Forms.frmFinale
             Solleva(Finale.TimerFischioIniziale, "OnTick")
+            ' Twenty idle seconds give a goal away, and no statement stays to click.
+            Solleva(Finale.TimerMelina, "OnTick", 20)
+            Assert.Equal("1", Finale.lblGol2.Text)
+            Assert.Empty(Risposte(Finale, "si"))
+            Solleva(Finale.TimerPallaAlCentro, "OnTick", 12)
             Segna(Finale, Finale.TimerPallaAlCentro, "si", 8, 10)
-            Segna(Finale, Finale.TimerPallaAlCentro, "no", 2, 2)
+            Segna(Finale, Finale.TimerPallaAlCentro, "no", 2, 1)
             Solleva(Finale.TimerPrincipale, "OnTick", 182)
             Assert.False(Eliminazione)
+            ' Staying in the game after full time does not end the match again.
+            Rispondi(DialogResult.No)
+            Finale.btnEsci.PerformClick()
+            Assert.False(Finale.TimerPrincipale.Enabled)
             Finale.btnTabellone.PerformClick()
 
             Assert.Equal("Tutta l'Italia festeggia: il Milan vince la Coppa", MyProject.Forms.frmTabellone.lblMessaggio.Text)
