@@ -305,7 +305,7 @@ Public Class frmSemifinale
             SommaTagRisposte = SommaTagRisposte + 2
         End If
         btnRisposta2.Text = Domanda(NumeroCasuale)
-Goldengol:
+Ricerca3:
         '==============================
         'BTN3
         Do
@@ -324,13 +324,13 @@ Goldengol:
             ' 3 means one of each and 4 means two false. A third true on 2, or a third false on 4,
             ' is redrawn, so the sum here ends at 4 or 5.
             If SommaTagRisposte = 2 Then
-                GoTo Goldengol
+                GoTo Ricerca3
             End If
             SommaTagRisposte = SommaTagRisposte + 1
         ElseIf Risposta(NumeroCasuale) = "2" Then
             BtnRisposta3.Tag = "no"
             If SommaTagRisposte = 4 Then
-                GoTo Goldengol
+                GoTo Ricerca3
             End If
             SommaTagRisposte = SommaTagRisposte + 2
         End If
@@ -339,7 +339,7 @@ Goldengol:
 
         '==============================
         'BTN4
-Goldengol2:
+Ricerca4:
         Do
             Randomize()
             NumeroCasuale = GeneraCasuali.Next(0, NumeroDomande + 1)
@@ -353,13 +353,13 @@ Goldengol2:
             ' must be true. Every set therefore ends with exactly two true and two false
             ' statements.
             If SommaTagRisposte = 4 Then
-                GoTo Goldengol2
+                GoTo Ricerca4
             End If
 
         ElseIf Risposta(NumeroCasuale) = "2" Then
             btnRisposta4.Tag = "no"
             If SommaTagRisposte = 5 Then
-                GoTo Goldengol2
+                GoTo Ricerca4
             End If
         End If
         btnRisposta4.Text = Domanda(NumeroCasuale)
