@@ -220,9 +220,8 @@ Public Class frmQuarti
         Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
-        Dim Risposta As Integer = MsgBox("Vuoi uscire dal gioco?", vbYesNo + vbQuestion)
         ' End terminates the whole application at once, without closing forms.
-        If Risposta = vbYes Then End
+        If MsgBox("Vuoi uscire dal gioco?", vbYesNo + vbQuestion) = vbYes Then End
         If InGioco Then
             TimerPrincipale.Enabled = True
             TimerMelina.Enabled = True
@@ -253,11 +252,7 @@ Ricerca1:
         ' DomandaSorteggiata must all have index NumeroDomande. The GoTo retries until it finds a
         ' question not yet drawn, so at least one must remain.
         Estratta = Random.Next(0, NumeroDomande + 1)
-        Dim Ok As Boolean = DomandaSorteggiata(Estratta)
-
-        If Ok = True Then
-            GoTo Ricerca1
-        End If
+        If DomandaSorteggiata(Estratta) Then GoTo Ricerca1
         DomandaSorteggiata(Estratta) = True
         If Risposta(Estratta) = "1" Then
             btnRisposta1.Tag = "si"
@@ -269,11 +264,7 @@ Ricerca1:
 
 Ricerca2:
         Estratta = Random.Next(0, NumeroDomande + 1)
-        Ok = DomandaSorteggiata(Estratta)
-
-        If Ok = True Then
-            GoTo Ricerca2
-        End If
+        If DomandaSorteggiata(Estratta) Then GoTo Ricerca2
         DomandaSorteggiata(Estratta) = True
         If Risposta(Estratta) = "1" Then
             btnRisposta2.Tag = "si"
@@ -282,7 +273,7 @@ Ricerca2:
         End If
 
         ' The second draw repeats until the two tags differ, giving exactly one true and one false
-        ' statement. Each rejected draw was already marked at 548, so it is used up for the rest
+        ' statement. Each rejected draw was already marked above, so it is used up for the rest
         ' of the game.
         If btnRisposta1.Tag = btnRisposta2.Tag Then GoTo Ricerca2
 
