@@ -121,7 +121,7 @@ Public Class frmQuarti
                 lblDomanda.Height = 30
                 lblDomanda.Text = "Golden gol: passa il turno la squadra che segna per prima."
                 Me.Update()
-                MsgBox("La partita è finita in parità." & Chr(13) & Chr(10) & "Si va ai tempi supplementari, con la regola del golden gol." & Chr(13) & Chr(10) & "Passa il turno la squadra che segna un gol per prima.")
+                MsgBox("La partita è finita in parità." & vbCrLf & "Si va ai tempi supplementari, con la regola del golden gol." & vbCrLf & "Passa il turno la squadra che segna un gol per prima.")
                 Dim GC As New SoundPlayer(Application.StartupPath & "\Suoni\fischioiniziale.wav")
                 GC.Play()
                 ' Golden-goal time restarts from the centre with the current score.
@@ -164,11 +164,11 @@ Public Class frmQuarti
         ' Only called with unequal scores: either regulation ended without a tie, or a golden goal
         ' was scored.
         If CInt(lblGol1.Text) > CInt(lblGol2.Text) Then
-            lblDomanda.Text = "Complimenti: la tua squadra passa il turno." & Chr(13) & Chr(10) & "Premi questo pulsante per aggiornare il tabellone:"
+            lblDomanda.Text = "Complimenti: la tua squadra passa il turno." & vbCrLf & "Premi questo pulsante per aggiornare il tabellone:"
             GID4.DrawImage(btnSquadra1.Image, Dest4, Sorg4, GraphicsUnit.Pixel)
         Else
             Eliminazione = True
-            lblDomanda.Text = "Passa il turno " & Articolo(CInt(Label2.Tag)) & Label2.Text & "." & Chr(13) & Chr(10) & "Premi il pulsante qui a destra per aggiornare il tabellone:"
+            lblDomanda.Text = "Passa il turno " & Articolo(CInt(Label2.Tag)) & Label2.Text & "." & vbCrLf & "Premi il pulsante qui a destra per aggiornare il tabellone:"
             GID4.DrawImage(btnSquadra2.Image, Dest4, Sorg4, GraphicsUnit.Pixel)
         End If
         btnVincente.Image = Imm4
@@ -308,7 +308,7 @@ Ricerca2:
         Dim InGioco As Boolean = TimerPrincipale.Enabled
         TimerPrincipale.Enabled = False
         TimerMelina.Enabled = False
-        MsgBox("Rispondi alla richiesta in basso." & Chr(13) & Chr(10) & "Se rispondi esattamente porti la palla avanti, sino a fare gol." & Chr(13) & Chr(10) & "La partita dura tre minuti." & Chr(13) & Chr(10) & "In caso di parità, la partita continua sino a quando una delle due squadre fa un golden gol." & Chr(13) & Chr(10) & "Se sei in vantaggio, attenzione a non perdere troppo tempo, perchè dopo 15 secondi di melina la palla passa alla squadra avversaria.", vbInformation)
+        MsgBox("Rispondi alla richiesta in basso." & vbCrLf & "Se rispondi esattamente porti la palla avanti, sino a fare gol." & vbCrLf & "La partita dura tre minuti." & vbCrLf & "In caso di parità, la partita continua sino a quando una delle due squadre fa un golden gol." & vbCrLf & "Se sei in vantaggio, attenzione a non perdere troppo tempo, perchè dopo 15 secondi di melina la palla passa alla squadra avversaria.", vbInformation)
         If InGioco Then
             TimerPrincipale.Enabled = True
             TimerMelina.Enabled = True
