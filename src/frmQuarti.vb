@@ -112,8 +112,8 @@ Public Class frmQuarti
    
             'Controlo se è pareggio
             If lblGol1.Text = lblGol2.Text Then
-                Dim car As New SoundPlayer(Application.StartupPath & "\Suoni\folla.wav")
-                car.Play()
+                Dim Folla As New SoundPlayer(Application.StartupPath & "\Suoni\folla.wav")
+                Folla.Play()
                 Label1.BackColor = Color.Yellow
                 Label2.BackColor = Color.Yellow
                 lblTempo.BackColor = Color.Yellow
@@ -122,8 +122,8 @@ Public Class frmQuarti
                 lblDomanda.Text = "Golden gol: passa il turno la squadra che segna per prima."
                 Me.Update()
                 MsgBox("La partita è finita in parità." & vbCrLf & "Si va ai tempi supplementari, con la regola del golden gol." & vbCrLf & "Passa il turno la squadra che segna un gol per prima.")
-                Dim GC As New SoundPlayer(Application.StartupPath & "\Suoni\fischioiniziale.wav")
-                GC.Play()
+                Dim Fischio As New SoundPlayer(Application.StartupPath & "\Suoni\fischioiniziale.wav")
+                Fischio.Play()
                 ' Golden-goal time restarts from the centre with the current score.
                 Posizione = 3
                 Call PosizionePallone()
