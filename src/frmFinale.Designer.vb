@@ -39,7 +39,7 @@ Partial Class frmFinale
         Me.btnSquadra1 = New System.Windows.Forms.PictureBox()
         Me.btnSquadra2 = New System.Windows.Forms.PictureBox()
         Me.btnRisposta4 = New System.Windows.Forms.Button()
-        Me.BtnRisposta3 = New System.Windows.Forms.Button()
+        Me.btnRisposta3 = New System.Windows.Forms.Button()
         Me.btnTabellone = New System.Windows.Forms.Button()
         Me.btnRisposta1 = New System.Windows.Forms.Button()
         Me.btnRisposta2 = New System.Windows.Forms.Button()
@@ -200,18 +200,18 @@ Partial Class frmFinale
         Me.btnRisposta4.UseVisualStyleBackColor = True
         Me.btnRisposta4.Visible = False
         '
-        'BtnRisposta3
+        'btnRisposta3
         '
-        Me.BtnRisposta3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnRisposta3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnRisposta3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.BtnRisposta3.Location = New System.Drawing.Point(3, 409)
-        Me.BtnRisposta3.Name = "BtnRisposta3"
-        Me.BtnRisposta3.Size = New System.Drawing.Size(290, 80)
-        Me.BtnRisposta3.TabIndex = 156
-        Me.BtnRisposta3.Tag = "1"
-        Me.BtnRisposta3.UseVisualStyleBackColor = True
-        Me.BtnRisposta3.Visible = False
+        Me.btnRisposta3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnRisposta3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnRisposta3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnRisposta3.Location = New System.Drawing.Point(3, 409)
+        Me.btnRisposta3.Name = "btnRisposta3"
+        Me.btnRisposta3.Size = New System.Drawing.Size(290, 80)
+        Me.btnRisposta3.TabIndex = 156
+        Me.btnRisposta3.Tag = "1"
+        Me.btnRisposta3.UseVisualStyleBackColor = True
+        Me.btnRisposta3.Visible = False
         '
         'btnTabellone
         '
@@ -290,7 +290,7 @@ Partial Class frmFinale
         Me.Controls.Add(Me.btnTabellone)
         Me.Controls.Add(Me.btnVincente)
         Me.Controls.Add(Me.btnRisposta4)
-        Me.Controls.Add(Me.BtnRisposta3)
+        Me.Controls.Add(Me.btnRisposta3)
         Me.Controls.Add(Me.btnRisposta1)
         Me.Controls.Add(Me.btnRisposta2)
         Me.Controls.Add(Me.lblDomanda)
@@ -333,7 +333,7 @@ Partial Class frmFinale
     Friend WithEvents btnSquadra1 As System.Windows.Forms.PictureBox
     Friend WithEvents btnSquadra2 As System.Windows.Forms.PictureBox
     Friend WithEvents btnRisposta4 As System.Windows.Forms.Button
-    Friend WithEvents BtnRisposta3 As System.Windows.Forms.Button
+    Friend WithEvents btnRisposta3 As System.Windows.Forms.Button
     Friend WithEvents btnTabellone As System.Windows.Forms.Button
     Friend WithEvents btnRisposta1 As System.Windows.Forms.Button
     Friend WithEvents btnRisposta2 As System.Windows.Forms.Button

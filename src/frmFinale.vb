@@ -115,7 +115,7 @@ Public Class frmFinale
             PicCentroCampo.Visible = False
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
             lblDomanda.BackColor = Color.LightGray
             lblDomanda.Font = New Font("Microsoft Sans Serif", 14, FontStyle.Regular)
@@ -169,7 +169,7 @@ Public Class frmFinale
         Dim R2 As New Rectangle(0, 0, 72, 72)
         btnRisposta1.Visible = False
         btnRisposta2.Visible = False
-        BtnRisposta3.Visible = False
+        btnRisposta3.Visible = False
         btnRisposta4.Visible = False
         lblDomanda.BackColor = Color.Yellow
         lblDomanda.Top = 480
@@ -202,7 +202,7 @@ Public Class frmFinale
         lblDomanda.Text = "Clicca le due frasi vere"
         btnRisposta1.Tag = ""
         btnRisposta2.Tag = ""
-        BtnRisposta3.Tag = ""
+        btnRisposta3.Tag = ""
         btnRisposta4.Tag = ""
         Dim Estrazione As Integer = 0
         Clic = 0
@@ -248,7 +248,7 @@ Public Class frmFinale
             Loop Until DomandaSorteggiata(Estrazione) = False
             DomandaSorteggiata(Estrazione) = True
             If Risposta(Estrazione) = "1" Then
-                BtnRisposta3.Tag = "si"
+                btnRisposta3.Tag = "si"
                 ' SommaTagRisposte counts a true statement as 1 and a false one as 2, so a sum of
                 ' 2 after two draws means two true; a third true one is redrawn to keep exactly
                 ' two true among the four.
@@ -258,7 +258,7 @@ Public Class frmFinale
                     SommaTagRisposte = SommaTagRisposte + 1
                 End If
             ElseIf Risposta(Estrazione) = "2" Then
-                BtnRisposta3.Tag = "no"
+                btnRisposta3.Tag = "no"
                 ' A sum of 4 after two draws means two false, so a third false one is redrawn; a
                 ' discarded question stays marked as drawn.
                 If SommaTagRisposte = 4 Then
@@ -269,7 +269,7 @@ Public Class frmFinale
             End If
             Exit Do
         Loop
-        BtnRisposta3.Text = Domanda(Estrazione)
+        btnRisposta3.Text = Domanda(Estrazione)
         ' quarta domanda:
         Do
             Do
@@ -296,7 +296,7 @@ Public Class frmFinale
         ' appaiono:
         btnRisposta1.Visible = True
         btnRisposta2.Visible = True
-        BtnRisposta3.Visible = True
+        btnRisposta3.Visible = True
         btnRisposta4.Visible = True
     End Sub
 
@@ -305,7 +305,7 @@ Public Class frmFinale
     ''' click, while two "si" clicks push it forward.
     ''' </summary>
     Private Sub btnRisposta1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRisposta1.Click, btnRisposta2.Click, _
-        BtnRisposta3.Click, btnRisposta4.Click
+        btnRisposta3.Click, btnRisposta4.Click
         sender.Text = ""
         sender.Visible = False
         Dim S As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\colpo.wav")
@@ -318,11 +318,11 @@ Public Class frmFinale
             Clic = 0
             btnRisposta1.Text = ""
             btnRisposta2.Text = ""
-            BtnRisposta3.Text = ""
+            btnRisposta3.Text = ""
             btnRisposta4.Text = ""
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
             Call PosizionePallone()
         Else
@@ -333,11 +333,11 @@ Public Class frmFinale
                 Posizione = Posizione + 1
                 btnRisposta1.Text = ""
                 btnRisposta2.Text = ""
-                BtnRisposta3.Text = ""
+                btnRisposta3.Text = ""
                 btnRisposta4.Text = ""
                 btnRisposta1.Visible = False
                 btnRisposta2.Visible = False
-                BtnRisposta3.Visible = False
+                btnRisposta3.Visible = False
                 btnRisposta4.Visible = False
                 Call PosizionePallone()
             End If
@@ -517,7 +517,7 @@ Public Class frmFinale
             ' As after a click, the set goes away; a goal would otherwise leave it clickable.
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
             Call PosizionePallone()
         End If

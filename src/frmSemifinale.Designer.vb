@@ -43,7 +43,7 @@ Partial Class frmSemifinale
         Me.btnSquadra1 = New System.Windows.Forms.PictureBox()
         Me.btnSquadra2 = New System.Windows.Forms.PictureBox()
         Me.btnVincente = New System.Windows.Forms.PictureBox()
-        Me.BtnRisposta3 = New System.Windows.Forms.Button()
+        Me.btnRisposta3 = New System.Windows.Forms.Button()
         Me.btnRisposta4 = New System.Windows.Forms.Button()
         CType(Me.PicCentroCampo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.btnSquadra1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -246,18 +246,18 @@ Partial Class frmSemifinale
         Me.btnVincente.TabStop = False
         Me.btnVincente.Visible = False
         '
-        'BtnRisposta3
+        'btnRisposta3
         '
-        Me.BtnRisposta3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnRisposta3.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnRisposta3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.BtnRisposta3.Location = New System.Drawing.Point(3, 411)
-        Me.BtnRisposta3.Name = "BtnRisposta3"
-        Me.BtnRisposta3.Size = New System.Drawing.Size(290, 80)
-        Me.BtnRisposta3.TabIndex = 150
-        Me.BtnRisposta3.Tag = "1"
-        Me.BtnRisposta3.UseVisualStyleBackColor = True
-        Me.BtnRisposta3.Visible = False
+        Me.btnRisposta3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnRisposta3.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnRisposta3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnRisposta3.Location = New System.Drawing.Point(3, 411)
+        Me.btnRisposta3.Name = "btnRisposta3"
+        Me.btnRisposta3.Size = New System.Drawing.Size(290, 80)
+        Me.btnRisposta3.TabIndex = 150
+        Me.btnRisposta3.Tag = "1"
+        Me.btnRisposta3.UseVisualStyleBackColor = True
+        Me.btnRisposta3.Visible = False
         '
         'btnRisposta4
         '
@@ -282,7 +282,7 @@ Partial Class frmSemifinale
         Me.ControlBox = False
         Me.Controls.Add(Me.btnTabellone)
         Me.Controls.Add(Me.btnRisposta4)
-        Me.Controls.Add(Me.BtnRisposta3)
+        Me.Controls.Add(Me.btnRisposta3)
         Me.Controls.Add(Me.btnVincente)
         Me.Controls.Add(Me.btnSquadra2)
         Me.Controls.Add(Me.btnSquadra1)
@@ -329,6 +329,6 @@ Partial Class frmSemifinale
     Friend WithEvents btnSquadra1 As System.Windows.Forms.PictureBox
     Friend WithEvents btnSquadra2 As System.Windows.Forms.PictureBox
     Friend WithEvents btnVincente As System.Windows.Forms.PictureBox
-    Friend WithEvents BtnRisposta3 As System.Windows.Forms.Button
+    Friend WithEvents btnRisposta3 As System.Windows.Forms.Button
     Friend WithEvents btnRisposta4 As System.Windows.Forms.Button
 End Class

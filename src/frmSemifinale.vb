@@ -100,7 +100,7 @@ Public Class frmSemifinale
             PicCentroCampo.Visible = False
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
             lblDomanda.BackColor = Color.LightGray
             lblDomanda.Font = New Font("Microsoft Sans Serif", 14, FontStyle.Regular)
@@ -263,7 +263,7 @@ Public Class frmSemifinale
         ' empty tag instead of one from the previous set.
         btnRisposta1.Tag = ""
         btnRisposta2.Tag = ""
-        BtnRisposta3.Tag = ""
+        btnRisposta3.Tag = ""
         btnRisposta4.Tag = ""
 
         Dim NumeroCasuale As Integer = 0
@@ -319,7 +319,7 @@ Ricerca3:
         Debug.WriteLine(NumeroCasuale)
 
         If Risposta(NumeroCasuale) = "1" Then
-            BtnRisposta3.Tag = "si"
+            btnRisposta3.Tag = "si"
             ' Sums add 1 per true and 2 per false statement. After two buttons, 2 means two true,
             ' 3 means one of each and 4 means two false. A third true on 2, or a third false on 4,
             ' is redrawn, so the sum here ends at 4 or 5.
@@ -328,14 +328,14 @@ Ricerca3:
             End If
             SommaTagRisposte = SommaTagRisposte + 1
         ElseIf Risposta(NumeroCasuale) = "2" Then
-            BtnRisposta3.Tag = "no"
+            btnRisposta3.Tag = "no"
             If SommaTagRisposte = 4 Then
                 GoTo Ricerca3
             End If
             SommaTagRisposte = SommaTagRisposte + 2
         End If
 
-        BtnRisposta3.Text = Domanda(NumeroCasuale)
+        btnRisposta3.Text = Domanda(NumeroCasuale)
 
         '==============================
         'BTN4
@@ -366,11 +366,11 @@ Ricerca4:
 
         btnRisposta1.Visible = True
         btnRisposta2.Visible = True
-        BtnRisposta3.Visible = True
+        btnRisposta3.Visible = True
         btnRisposta4.Visible = True
 
     End Sub
-    Private Sub btnRisposta1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRisposta1.Click, BtnRisposta3.Click, btnRisposta4.Click, btnRisposta2.Click
+    Private Sub btnRisposta1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRisposta1.Click, btnRisposta3.Click, btnRisposta4.Click, btnRisposta2.Click
         sender.Text = ""
         ' Hiding the clicked button keeps one true statement from counting twice toward Clic.
         sender.Visible = False
@@ -384,11 +384,11 @@ Ricerca4:
             Clic = 0
             btnRisposta1.Text = ""
             btnRisposta2.Text = ""
-            BtnRisposta3.Text = ""
+            btnRisposta3.Text = ""
             btnRisposta4.Text = ""
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
 
             PosizionePallone()
@@ -403,11 +403,11 @@ Ricerca4:
             Posizione = Posizione + 1
             btnRisposta1.Text = ""
             btnRisposta2.Text = ""
-            BtnRisposta3.Text = ""
+            btnRisposta3.Text = ""
             btnRisposta4.Text = ""
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
 
             PosizionePallone()
@@ -607,7 +607,7 @@ Ricerca4:
             ' As after a click, the set goes away; a goal would otherwise leave it clickable.
             btnRisposta1.Visible = False
             btnRisposta2.Visible = False
-            BtnRisposta3.Visible = False
+            btnRisposta3.Visible = False
             btnRisposta4.Visible = False
             PosizionePallone()
         End If
