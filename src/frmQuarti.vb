@@ -188,23 +188,23 @@ Public Class frmQuarti
             Dim rotazione As Integer = 0
             Dim Random As New Random
             Randomize()
-            ' Next(2, 6) returns 2 to 5, so the Select below sees 1 to 4.
+            ' Next(2, 6) returns 2 to 5, so one of applauso2 to applauso5 plays.
             rotazione = Random.Next(2, 6)
 
-            Select Case rotazione - 1
-                Case 0
+            Select Case rotazione
+                Case 1
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
                     App.Play()
-                Case 1
+                Case 2
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso2.wav")
                     App.Play()
-                Case 2
+                Case 3
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso3.wav")
                     App.Play()
-                Case 3
+                Case 4
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso4.wav")
                     App.Play()
-                Case 4
+                Case 5
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso5.wav")
                     App.Play()
             End Select
@@ -375,23 +375,23 @@ Ricerca2:
             Dim rotazione As Integer = 0
             Dim Random As New Random
             Randomize()
-            ' Next(2, 6) returns 2 to 5, so the Select below sees 1 to 4.
+            ' Next(2, 6) returns 2 to 5, so one of applauso2 to applauso5 plays.
             rotazione = Random.Next(2, 6)
 
-            Select Case rotazione - 1
-                Case 0
+            Select Case rotazione
+                Case 1
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
                     App.Play()
-                Case 1
+                Case 2
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso2.wav")
                     App.Play()
-                Case 2
+                Case 3
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso3.wav")
                     App.Play()
-                Case 3
+                Case 4
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso4.wav")
                     App.Play()
-                Case 4
+                Case 5
                     Dim App As New SoundPlayer(Application.StartupPath & "\Suoni\applauso5.wav")
                     App.Play()
             End Select

@@ -201,19 +201,19 @@ Public Class frmSemifinale
                 Randomize()
                 ' Next(2, 6) returns 2 to 5, so one of applauso2 to applauso5 plays.
                 NumeroCasuale = GeneraCasuali.Next(2, 6)
-                If NumeroCasuale - 1 = 0 Then
+                If NumeroCasuale = 1 Then
                     Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
                     Colpo.Play()
-                ElseIf NumeroCasuale - 1 = 1 Then
+                ElseIf NumeroCasuale = 2 Then
                     Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso2.wav")
                     Colpo.Play()
-                ElseIf NumeroCasuale - 1 = 2 Then
+                ElseIf NumeroCasuale = 3 Then
                     Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso3.wav")
                     Colpo.Play()
-                ElseIf NumeroCasuale - 1 = 3 Then
+                ElseIf NumeroCasuale = 4 Then
                     Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso4.wav")
                     Colpo.Play()
-                ElseIf NumeroCasuale - 1 = 4 Then
+                ElseIf NumeroCasuale = 5 Then
                     Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso5.wav")
                     Colpo.Play()
             End If
@@ -444,20 +444,20 @@ Ricerca4:
 
         ' Posizione 1 to 7 selects Sfondo1 to Sfondo7; any other value leaves only the cleared
         ' background.
-        Select Case Posizione - 1
-            Case 0
-                Grafici22.DrawImage(My.Resources.Sfondo1, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+        Select Case Posizione
             Case 1
-                Grafici22.DrawImage(My.Resources.Sfondo2, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+                Grafici22.DrawImage(My.Resources.Sfondo1, rett_dst22, rett_src22, GraphicsUnit.Pixel)
             Case 2
-                Grafici22.DrawImage(My.Resources.Sfondo3, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+                Grafici22.DrawImage(My.Resources.Sfondo2, rett_dst22, rett_src22, GraphicsUnit.Pixel)
             Case 3
-                Grafici22.DrawImage(My.Resources.Sfondo4, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+                Grafici22.DrawImage(My.Resources.Sfondo3, rett_dst22, rett_src22, GraphicsUnit.Pixel)
             Case 4
-                Grafici22.DrawImage(My.Resources.Sfondo5, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+                Grafici22.DrawImage(My.Resources.Sfondo4, rett_dst22, rett_src22, GraphicsUnit.Pixel)
             Case 5
-                Grafici22.DrawImage(My.Resources.Sfondo6, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+                Grafici22.DrawImage(My.Resources.Sfondo5, rett_dst22, rett_src22, GraphicsUnit.Pixel)
             Case 6
+                Grafici22.DrawImage(My.Resources.Sfondo6, rett_dst22, rett_src22, GraphicsUnit.Pixel)
+            Case 7
                 Grafici22.DrawImage(My.Resources.Sfondo7, rett_dst22, rett_src22, GraphicsUnit.Pixel)
         End Select
 
@@ -510,19 +510,19 @@ Ricerca4:
             Randomize()
             ' Next(2, 6) returns 2 to 5, so one of applauso2 to applauso5 plays.
             NumeroCasuale = GeneraCasuali.Next(2, 6)
-            If NumeroCasuale - 1 = 0 Then
+            If NumeroCasuale = 1 Then
                 Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
                 Colpo.Play()
-            ElseIf NumeroCasuale - 1 = 1 Then
+            ElseIf NumeroCasuale = 2 Then
                 Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso2.wav")
                 Colpo.Play()
-            ElseIf NumeroCasuale - 1 = 2 Then
+            ElseIf NumeroCasuale = 3 Then
                 Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso3.wav")
                 Colpo.Play()
-            ElseIf NumeroCasuale - 1 = 3 Then
+            ElseIf NumeroCasuale = 4 Then
                 Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso4.wav")
                 Colpo.Play()
-            ElseIf NumeroCasuale - 1 = 4 Then
+            ElseIf NumeroCasuale = 5 Then
                 Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso5.wav")
                 Colpo.Play()
             End If
