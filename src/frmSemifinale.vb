@@ -187,38 +187,38 @@ Public Class frmSemifinale
         frmTabellone.Gol10.Text = lblGol2.Text
 
 
-            ' In golden-goal mode this is reached only after a goal, whose sound PosizionePallone
-            ' has already played.
-            If lblTempo.Text = "Golden gol" Then
+        ' In golden-goal mode this is reached only after a goal, whose sound PosizionePallone
+        ' has already played.
+        If lblTempo.Text = "Golden gol" Then
 
-            Else
-                'APPLAUSO
-                '=============================================================================================================
+        Else
+            'APPLAUSO
+            '=============================================================================================================
 
-                Dim NumeroCasuale As Integer
-                NumeroCasuale = 0
-                Dim GeneraCasuali As New Random()
-                Randomize()
-                ' Next(2, 6) returns 2 to 5, so one of applauso2 to applauso5 plays.
-                NumeroCasuale = GeneraCasuali.Next(2, 6)
-                If NumeroCasuale = 1 Then
-                    Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
-                    Colpo.Play()
-                ElseIf NumeroCasuale = 2 Then
-                    Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso2.wav")
-                    Colpo.Play()
-                ElseIf NumeroCasuale = 3 Then
-                    Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso3.wav")
-                    Colpo.Play()
-                ElseIf NumeroCasuale = 4 Then
-                    Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso4.wav")
-                    Colpo.Play()
-                ElseIf NumeroCasuale = 5 Then
-                    Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso5.wav")
-                    Colpo.Play()
+            Dim NumeroCasuale As Integer
+            NumeroCasuale = 0
+            Dim GeneraCasuali As New Random()
+            Randomize()
+            ' Next(2, 6) returns 2 to 5, so one of applauso2 to applauso5 plays.
+            NumeroCasuale = GeneraCasuali.Next(2, 6)
+            If NumeroCasuale = 1 Then
+                Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
+                Colpo.Play()
+            ElseIf NumeroCasuale = 2 Then
+                Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso2.wav")
+                Colpo.Play()
+            ElseIf NumeroCasuale = 3 Then
+                Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso3.wav")
+                Colpo.Play()
+            ElseIf NumeroCasuale = 4 Then
+                Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso4.wav")
+                Colpo.Play()
+            ElseIf NumeroCasuale = 5 Then
+                Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso5.wav")
+                Colpo.Play()
             End If
 
-            End If
+        End If
 
     End Sub
 
