@@ -56,7 +56,6 @@ Public Class frmFinale
         lblDomanda.Top = 480
         lblDomanda.Height = 30
         lblDomanda.Text = "Finale: " & Label1.Text & " - " & Label2.Text
-        Dim Random As System.Random = New System.Random()
         Colore(1) = Color.White
         Colore(2) = Color.Red
         Colore(3) = Color.Yellow
@@ -213,7 +212,7 @@ Public Class frmFinale
             Randomize()
             ' Next(0, NumeroDomande + 1) yields 0 to NumeroDomande inclusive; at least four
             ' undrawn questions must remain, or a draw loop never ends.
-            Estrazione = CInt(Random.Next(0, NumeroDomande + 1))
+            Estrazione = Random.Next(0, NumeroDomande + 1)
         Loop Until DomandaSorteggiata(Estrazione) = False
         DomandaSorteggiata(Estrazione) = True
         ' Only "1" and "2" set a tag; any other Risposta leaves the tag empty, and an empty tag
@@ -229,7 +228,7 @@ Public Class frmFinale
         ' seconda domanda:
         Do
             Randomize()
-            Estrazione = CInt(Random.Next(0, NumeroDomande + 1))
+            Estrazione = Random.Next(0, NumeroDomande + 1)
         Loop Until DomandaSorteggiata(Estrazione) = False
         DomandaSorteggiata(Estrazione) = True
         If Risposta(Estrazione) = "1" Then
@@ -244,7 +243,7 @@ Public Class frmFinale
         Do
             Do
                 Randomize()
-                Estrazione = CInt(Random.Next(0, NumeroDomande + 1))
+                Estrazione = Random.Next(0, NumeroDomande + 1)
             Loop Until DomandaSorteggiata(Estrazione) = False
             DomandaSorteggiata(Estrazione) = True
             If Risposta(Estrazione) = "1" Then
@@ -274,7 +273,7 @@ Public Class frmFinale
         Do
             Do
                 Randomize()
-                Estrazione = CInt(Random.Next(0, NumeroDomande + 1))
+                Estrazione = Random.Next(0, NumeroDomande + 1)
             Loop Until DomandaSorteggiata(Estrazione) = False
             DomandaSorteggiata(Estrazione) = True
             If Risposta(Estrazione) = "1" Then
@@ -418,7 +417,7 @@ Public Class frmFinale
             Casuale = 0
             Dim Random As System.Random = New System.Random()
             Randomize()
-            Casuale = CInt(Random.Next(2, 6))
+            Casuale = Random.Next(2, 6)
             Select Case Casuale
                 Case 1
                     Dim S As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\applauso1.wav")
