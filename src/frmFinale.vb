@@ -554,9 +554,9 @@ Public Class frmFinale
             ' Every 25 ms a piece drifts -2 to 2 pixels sideways and falls 2 to 3; the upper bound
             ' of Next is exclusive.
             Coriandolo.Left += Caso.Next(-2, 3)
-            Coriandolo.Top += Caso.Next(2, 4)
-            Coriandolo.Width = Caso.Next(2, 5)
-            Coriandolo.Height = Caso.Next(2, 5)
+            Coriandolo.Top += Caso.Next(2, maxSpeed)
+            Coriandolo.Width = Caso.Next(2, maxSize)
+            Coriandolo.Height = Caso.Next(2, maxSize)
             ' A piece that passes the bottom restarts at the top edge, so the fall repeats for as
             ' long as the timer runs.
             If Coriandolo.Top > Me.ClientSize.Height Then Coriandolo.Top = 0
