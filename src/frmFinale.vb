@@ -31,7 +31,7 @@ Public Class frmFinale
     Private Const maxSize As Integer = 5
     Private Const maxSpeed As Integer = 4
 
-    Private Sub frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFinale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim S As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\folla.wav")
         S.Play()
         Dim OriginaleChiaro As New Bitmap(72, 72)
@@ -568,7 +568,7 @@ Public Class frmFinale
         Me.Invalidate()
     End Sub
 
-    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles MyBase.Paint
+    Private Sub frmFinale_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles MyBase.Paint
         ' Stays False until FinePartita, so the pieces created at load are not painted during
         ' play.
         If CadutaCoriandoli Then

@@ -27,7 +27,7 @@ Public Class frmQuarti
     ''' Copies the 72x72 top-left part of each team image and each name and Tag from the bracket
     ''' form. Label2.Tag must convert to Integer for Articolo in FinePartita.
     ''' </summary>
-    Private Sub frmPartita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmQuarti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Suono As New SoundPlayer(Application.StartupPath & "\Suoni\folla.wav")
         Suono.Play()

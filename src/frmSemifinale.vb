@@ -17,7 +17,7 @@ Public Class frmSemifinale
     Dim Clic As Integer = 0
     Dim SommaTagRisposte As Integer = 0
 
-    Private Sub frmPartita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSemifinale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Colpo As New System.Media.SoundPlayer(Application.StartupPath & "\Suoni\folla.wav")
         Colpo.Play()
