@@ -36,20 +36,20 @@ Partial Class frmFinale
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnEsci = New System.Windows.Forms.Button()
-        Me.btnSquadra1 = New System.Windows.Forms.PictureBox()
-        Me.btnSquadra2 = New System.Windows.Forms.PictureBox()
+        Me.PicSquadra1 = New System.Windows.Forms.PictureBox()
+        Me.PicSquadra2 = New System.Windows.Forms.PictureBox()
         Me.btnRisposta4 = New System.Windows.Forms.Button()
         Me.btnRisposta3 = New System.Windows.Forms.Button()
         Me.btnTabellone = New System.Windows.Forms.Button()
         Me.btnRisposta1 = New System.Windows.Forms.Button()
         Me.btnRisposta2 = New System.Windows.Forms.Button()
         Me.lblDomanda = New System.Windows.Forms.Label()
-        Me.btnVincente = New System.Windows.Forms.PictureBox()
+        Me.PicVincente = New System.Windows.Forms.PictureBox()
         Me.TimerCoriandoli = New System.Windows.Forms.Timer(Me.components)
         CType(Me.PicCentroCampo, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.btnSquadra1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.btnSquadra2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.btnVincente, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSquadra1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSquadra2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicVincente, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'lblTempo
@@ -169,23 +169,23 @@ Partial Class frmFinale
         Me.btnEsci.UseVisualStyleBackColor = True
         Me.btnEsci.Visible = False
         '
-        'btnSquadra1
+        'PicSquadra1
         '
-        Me.btnSquadra1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.btnSquadra1.Location = New System.Drawing.Point(82, 3)
-        Me.btnSquadra1.Name = "btnSquadra1"
-        Me.btnSquadra1.Size = New System.Drawing.Size(72, 72)
-        Me.btnSquadra1.TabIndex = 147
-        Me.btnSquadra1.TabStop = False
+        Me.PicSquadra1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PicSquadra1.Location = New System.Drawing.Point(82, 3)
+        Me.PicSquadra1.Name = "PicSquadra1"
+        Me.PicSquadra1.Size = New System.Drawing.Size(72, 72)
+        Me.PicSquadra1.TabIndex = 147
+        Me.PicSquadra1.TabStop = False
         '
-        'btnSquadra2
+        'PicSquadra2
         '
-        Me.btnSquadra2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.btnSquadra2.Location = New System.Drawing.Point(629, 3)
-        Me.btnSquadra2.Name = "btnSquadra2"
-        Me.btnSquadra2.Size = New System.Drawing.Size(72, 72)
-        Me.btnSquadra2.TabIndex = 148
-        Me.btnSquadra2.TabStop = False
+        Me.PicSquadra2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PicSquadra2.Location = New System.Drawing.Point(629, 3)
+        Me.PicSquadra2.Name = "PicSquadra2"
+        Me.PicSquadra2.Size = New System.Drawing.Size(72, 72)
+        Me.PicSquadra2.TabIndex = 148
+        Me.PicSquadra2.TabStop = False
         '
         'btnRisposta4
         '
@@ -265,15 +265,15 @@ Partial Class frmFinale
         Me.lblDomanda.Text = "Finale"
         Me.lblDomanda.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'btnVincente
+        'PicVincente
         '
-        Me.btnVincente.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.btnVincente.Location = New System.Drawing.Point(3, 470)
-        Me.btnVincente.Name = "btnVincente"
-        Me.btnVincente.Size = New System.Drawing.Size(72, 72)
-        Me.btnVincente.TabIndex = 158
-        Me.btnVincente.TabStop = False
-        Me.btnVincente.Visible = False
+        Me.PicVincente.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PicVincente.Location = New System.Drawing.Point(3, 470)
+        Me.PicVincente.Name = "PicVincente"
+        Me.PicVincente.Size = New System.Drawing.Size(72, 72)
+        Me.PicVincente.TabIndex = 158
+        Me.PicVincente.TabStop = False
+        Me.PicVincente.Visible = False
         '
         'TimerCoriandoli
         '
@@ -288,14 +288,14 @@ Partial Class frmFinale
         Me.ClientSize = New System.Drawing.Size(784, 584)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnTabellone)
-        Me.Controls.Add(Me.btnVincente)
+        Me.Controls.Add(Me.PicVincente)
         Me.Controls.Add(Me.btnRisposta4)
         Me.Controls.Add(Me.btnRisposta3)
         Me.Controls.Add(Me.btnRisposta1)
         Me.Controls.Add(Me.btnRisposta2)
         Me.Controls.Add(Me.lblDomanda)
-        Me.Controls.Add(Me.btnSquadra2)
-        Me.Controls.Add(Me.btnSquadra1)
+        Me.Controls.Add(Me.PicSquadra2)
+        Me.Controls.Add(Me.PicSquadra1)
         Me.Controls.Add(Me.btnEsci)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
@@ -310,9 +310,9 @@ Partial Class frmFinale
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         CType(Me.PicCentroCampo, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnSquadra1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnSquadra2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnVincente, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSquadra1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSquadra2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicVincente, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -330,14 +330,14 @@ Partial Class frmFinale
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents btnEsci As System.Windows.Forms.Button
-    Friend WithEvents btnSquadra1 As System.Windows.Forms.PictureBox
-    Friend WithEvents btnSquadra2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicSquadra1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicSquadra2 As System.Windows.Forms.PictureBox
     Friend WithEvents btnRisposta4 As System.Windows.Forms.Button
     Friend WithEvents btnRisposta3 As System.Windows.Forms.Button
     Friend WithEvents btnTabellone As System.Windows.Forms.Button
     Friend WithEvents btnRisposta1 As System.Windows.Forms.Button
     Friend WithEvents btnRisposta2 As System.Windows.Forms.Button
     Friend WithEvents lblDomanda As System.Windows.Forms.Label
-    Friend WithEvents btnVincente As System.Windows.Forms.PictureBox
+    Friend WithEvents PicVincente As System.Windows.Forms.PictureBox
     Friend WithEvents TimerCoriandoli As System.Windows.Forms.Timer
 End Class

@@ -41,7 +41,7 @@ Public Class frmFinale
         ' Copies the 72 x 72 top-left region of the bracket's first and fourteenth team pictures;
         ' the Tag is carried over so Articolo can use it when the winner is named.
         G.DrawImage(frmTabellone.PictureBox1.Image, R2, R3, GraphicsUnit.Pixel)
-        btnSquadra1.Image = OriginaleChiaro
+        PicSquadra1.Image = OriginaleChiaro
         Label1.Text = frmTabellone.Label1.Text
         Label1.Tag = frmTabellone.Label1.Tag
         Dim OriginaleChiaro2 As New Bitmap(72, 72)
@@ -49,7 +49,7 @@ Public Class frmFinale
         Dim R4 As New Rectangle(0, 0, 72, 72)
         Dim R5 As New Rectangle(0, 0, 72, 72)
         G2.DrawImage(frmTabellone.PictureBox14.Image, R5, R4, GraphicsUnit.Pixel)
-        btnSquadra2.Image = OriginaleChiaro2
+        PicSquadra2.Image = OriginaleChiaro2
         Label2.Text = frmTabellone.Label14.Text
         Label2.Tag = frmTabellone.Label14.Tag
         lblDomanda.BackColor = Color.LightGray
@@ -177,15 +177,15 @@ Public Class frmFinale
         lblDomanda.ForeColor = Color.Black
         If CInt(lblGol1.Text) > CInt(lblGol2.Text) Then
             lblDomanda.Text = "Congratulazioni: la tua squadra ha vinto la Coppa." & vbNewLine & "Premi questo pulsante per aggiornare il tabellone:"
-            G.DrawImage(btnSquadra1.Image, R2, R3, GraphicsUnit.Pixel)
+            G.DrawImage(PicSquadra1.Image, R2, R3, GraphicsUnit.Pixel)
         Else
             ' Set only when the first team does not win.
             Eliminazione = True
             lblDomanda.Text = "Vince la Coppa " & Articolo(Label2.Tag) & Label2.Text & "." & vbNewLine & "Premi questo pulsante per aggiornare il tabellone:"
-            G.DrawImage(btnSquadra2.Image, R2, R3, GraphicsUnit.Pixel)
+            G.DrawImage(PicSquadra2.Image, R2, R3, GraphicsUnit.Pixel)
         End If
-        btnVincente.Image = OriginaleChiaro
-        btnVincente.Visible = True
+        PicVincente.Image = OriginaleChiaro
+        PicVincente.Visible = True
         btnTabellone.Visible = True
         ' registra il gol nel tabellone:
         frmTabellone.Gol13.Text = lblGol1.Text

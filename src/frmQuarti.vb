@@ -40,7 +40,7 @@ Public Class frmQuarti
         Sorg1 = New Rectangle(0, 0, 72, 72)
         Dest1 = New Rectangle(0, 0, 72, 72)
         GID1.DrawImage(frmTabellone.PictureBox1.Image, Dest1, Sorg1, GraphicsUnit.Pixel)
-        btnSquadra1.Image = Imm1
+        PicSquadra1.Image = Imm1
         Label1.Text = frmTabellone.Label1.Text
         Label1.Tag = frmTabellone.Label1.Tag
 
@@ -52,7 +52,7 @@ Public Class frmQuarti
         Sorg2 = New Rectangle(0, 0, 72, 72)
         Dest2 = New Rectangle(0, 0, 72, 72)
         GID2.DrawImage(frmTabellone.PictureBox2.Image, Dest2, Sorg2, GraphicsUnit.Pixel)
-        btnSquadra2.Image = Imm2
+        PicSquadra2.Image = Imm2
         Label2.Text = frmTabellone.Label2.Text
         Label2.Tag = frmTabellone.Label2.Tag
 
@@ -165,14 +165,14 @@ Public Class frmQuarti
         ' was scored.
         If CInt(lblGol1.Text) > CInt(lblGol2.Text) Then
             lblDomanda.Text = "Complimenti: la tua squadra passa il turno." & vbCrLf & "Premi questo pulsante per aggiornare il tabellone:"
-            GID4.DrawImage(btnSquadra1.Image, Dest4, Sorg4, GraphicsUnit.Pixel)
+            GID4.DrawImage(PicSquadra1.Image, Dest4, Sorg4, GraphicsUnit.Pixel)
         Else
             Eliminazione = True
             lblDomanda.Text = "Passa il turno " & Articolo(CInt(Label2.Tag)) & Label2.Text & "." & vbCrLf & "Premi il pulsante qui a destra per aggiornare il tabellone:"
-            GID4.DrawImage(btnSquadra2.Image, Dest4, Sorg4, GraphicsUnit.Pixel)
+            GID4.DrawImage(PicSquadra2.Image, Dest4, Sorg4, GraphicsUnit.Pixel)
         End If
-        btnVincente.Image = Imm4
-        btnVincente.Visible = True
+        PicVincente.Image = Imm4
+        PicVincente.Visible = True
 
         btnTabellone.Visible = True
 

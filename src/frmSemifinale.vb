@@ -32,7 +32,7 @@ Public Class frmSemifinale
         ' Uses the default frmTabellone instance, so PictureBox9 must hold an image before this
         ' form loads. Only the top-left 72x72 pixels are copied into a new bitmap.
         Grafici1.DrawImage(frmTabellone.PictureBox9.Image, rett_dst1, rett_src1, GraphicsUnit.Pixel)
-        btnSquadra1.Image = ImmagineNew1
+        PicSquadra1.Image = ImmagineNew1
         Label1.Text = frmTabellone.Label9.Text
         ' The Tag is kept because it is the value later passed to Articolo.
         Label1.Tag = frmTabellone.Label9.Tag
@@ -43,7 +43,7 @@ Public Class frmSemifinale
         Dim rett_src2 As Rectangle = New Rectangle(0, 0, 72, 72)
         Dim rett_dst2 As Rectangle = New Rectangle(0, 0, 72, 72)
         Grafici2.DrawImage(frmTabellone.PictureBox10.Image, rett_dst2, rett_src2, GraphicsUnit.Pixel)
-        btnSquadra2.Image = ImmagineNew2
+        PicSquadra2.Image = ImmagineNew2
         Label2.Text = frmTabellone.Label10.Text
         Label2.Tag = frmTabellone.Label10.Tag
 
@@ -165,7 +165,7 @@ Public Class frmSemifinale
         If CInt(lblGol1.Text) > CInt(lblGol2.Text) Then
             lblDomanda.Text = "Complimenti: la tua squadra va in finale." _
                 & vbCrLf & "Premi il pulsante qui a destra per aggiornare il tabellone:"
-            Grafici3.DrawImage(btnSquadra1.Image, rett_dst3, rett_src3, GraphicsUnit.Pixel)
+            Grafici3.DrawImage(PicSquadra1.Image, rett_dst3, rett_src3, GraphicsUnit.Pixel)
 
         Else
             ' Set only when the second team goes through.
@@ -174,11 +174,11 @@ Public Class frmSemifinale
             ' throws.
             lblDomanda.Text = "Va in finale " & Articolo(CInt(Label2.Tag)) & Label2.Text & "." _
                 & vbCrLf & "Premi il pulsante qui a destra per aggiornare il tabellone:"
-            Grafici3.DrawImage(btnSquadra2.Image, rett_dst3, rett_src3, GraphicsUnit.Pixel)
+            Grafici3.DrawImage(PicSquadra2.Image, rett_dst3, rett_src3, GraphicsUnit.Pixel)
         End If
 
-        btnVincente.Image = ImmagineNew3
-        btnVincente.Visible = True
+        PicVincente.Image = ImmagineNew3
+        PicVincente.Visible = True
         btnTabellone.Visible = True
 
         ' Slot 9 of the bracket is the first team and slot 10 the second, matching what the load
